@@ -1,0 +1,80 @@
+Imports i8172W_vbDemo
+Imports i8172W_vbDemo.XPAC_IO
+
+' All tests share the one stand-in library, so they live in one class and run one at a time.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly form As New Form1()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Function Ctl(Of T As Control)(name As String) As T
+        Return DirectCast(form.Controls(name), T)
+    End Function
+
+    Private Sub Choose(combo As String, index As Integer)
+        Ctl(Of ComboBox)(combo).SelectedIndex = index
+    End Sub
+
+    Private Function Click(button As String, Optional input As String = Nothing, Optional text As String = Nothing, Optional output As String = Nothing) As String
+        If input IsNot Nothing Then Ctl(Of TextBox)(input).Text = text
+        Ctl(Of Button)(button).PerformClick()
+        Return If(output Is Nothing, Nothing, Ctl(Of TextBox)(output).Text)
+    End Function
+
+    <Fact>
+    Public Sub Start_SelectsDefaultsAndInitialisesSlot1()
+        ' Written before Load, so only Load's Initial(1) clears it.
+        i8172W.WriteDOGroup(1, 0, 1, &H77UI)
+        form.Show()
+        For Each pair In {"cbbSlot=1", "cbbPort=0", "cbbDOgroup=0", "cbbDIgroup=9", "cbbAOgroup=0", "cbbAIgroup=8", "cbbDIOgroup=0 (or 8)", "cbbAIChannel=0", "cbbAOChannel=0"}
+            Dim parts = pair.Split("="c)
+            Assert.Equal(parts(1), form.Controls(parts(0)).Text)
+        Next
+        Assert.Equal("0", Click("button2", output:="tbDI"))
+        ' DO group 1 is what the DI list shows as "9".
+        Choose("cbbDOgroup", 1)
+        Click("button1", "tbDO", "3C")
+        Assert.Equal("3C", Click("button2", output:="tbDI"))
+    End Sub
+
+    <Fact>
+    Public Sub ChooseSlot_InitialisesThatSlotAndButtonsUseSlotAndPort()
+        form.Show()
+        Click("button1", "tbDO", "12AB")
+        Choose("cbbSlot", 2)
+        Choose("cbbPort", 1)
+        Choose("cbbDIgroup", 0)
+        Click("button1", "tbDO", "5A")
+        Assert.Equal("5A", Click("button2", output:="tbDI"))
+        Choose("cbbPort", 0)
+        Assert.Equal("0", Click("button2", output:="tbDI"))
+        Choose("cbbSlot", 0)
+        Assert.Equal("0", Click("button2", output:="tbDI"))
+    End Sub
+
+    <Fact>
+    Public Sub WriteDOGroup_ReadsBackFromDIGroup8()
+        form.Show()
+        Choose("cbbDIgroup", 0)
+        Click("button1", "tbDO", "12AB")
+        Assert.Equal("12AB", Click("button2", output:="tbDI"))
+    End Sub
+
+    <Fact>
+    Public Sub WriteAOFloat_ReadsBackFromAI()
+        form.Show()
+        Click("button3", "tbAO", "5.0")
+        Assert.Equal("5.002443", Click("button4", output:="tbAI"))
+    End Sub
+
+    <Fact>
+    Public Sub WriteDOGroupInDIO_ReadsBackFromDIO()
+        form.Show()
+        Click("button6", "tbDOinDIO", "A5")
+        Assert.Equal("A5", Click("button5", output:="tbDIinDIO"))
+    End Sub
+End Class
