@@ -8,6 +8,7 @@
  * not ready, or with anything out of range, returns non-zero and changes nothing.
  */
 #include <stdint.h>
+#include <string.h>
 
 #define SLOTS 7
 #define PORTS 2
@@ -33,15 +34,22 @@ static int check(int slot, int port, int group)
     return OK;
 }
 
+/* The checks of an analog call, on a module with the given number of channels. */
+static int check_analog(int slot, int port, int group, int bitMode, int type, short ch, int channels)
+{
+    int err = check(slot, port, group);
+    if (err != OK) return err;
+    if (ch < 0 || ch >= channels) return ERR_CHANNEL;
+    if (bitMode != BIT_12) return ERR_BIT_MODE;
+    if (type != MINUS10_10V) return ERR_RANGE;
+    return OK;
+}
+
 int Initial(int slot)
 {
-    int port, group, ch;
     if (slot < 1 || slot > SLOTS) return ERR_SLOT;
-    for (port = 0; port < PORTS; port++)
-        for (group = 0; group < GROUPS; group++) {
-            words[slot][port][group] = 0;
-            for (ch = 0; ch < AO_CHANNELS; ch++) codes[slot][port][group][ch] = 0;
-        }
+    memset(words[slot], 0, sizeof words[slot]);
+    memset(codes[slot], 0, sizeof codes[slot]);
     ready[slot] = 1;
     return OK;
 }
@@ -71,12 +79,9 @@ uint32_t ReadDIGroupInDIO(int slot, int port, int group)
 int WriteAOFloat(int slot, int port, int group, int bitMode, short ch, int type, float value, int upDownMode)
 {
     double code;
-    int err = check(slot, port, group);
+    int err = check_analog(slot, port, group, bitMode, type, ch, AO_CHANNELS);
     (void)upDownMode;
     if (err != OK) return err;
-    if (ch < 0 || ch >= AO_CHANNELS) return ERR_CHANNEL;
-    if (bitMode != BIT_12) return ERR_BIT_MODE;
-    if (type != MINUS10_10V) return ERR_RANGE;
     code = value * 2047.0 / 10.0;
     code = (double)(long)(code < 0 ? code - 0.5 : code + 0.5);   /* to the nearest */
     if (code > 2047) code = 2047;
@@ -87,11 +92,8 @@ int WriteAOFloat(int slot, int port, int group, int bitMode, short ch, int type,
 
 int ReadAI(int slot, int port, int group, int bitMode, int type, short ch, float *value)
 {
-    int err = check(slot, port, group);
+    int err = check_analog(slot, port, group, bitMode, type, ch, AI_CHANNELS);
     if (err != OK) return err;
-    if (ch < 0 || ch >= AI_CHANNELS) return ERR_CHANNEL;
-    if (bitMode != BIT_12) return ERR_BIT_MODE;
-    if (type != MINUS10_10V) return ERR_RANGE;
     *value = ch < AO_CHANNELS ? (float)(codes[slot][port][group][ch] * 10.0 / 2047.0) : 0.0f;
     return OK;
 }
