@@ -46,6 +46,7 @@ Public Class Form1
             writeData = UInt32.Parse(Me.tbDO.Text, Globalization.NumberStyles.HexNumber)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+            Exit Sub
         End Try
 
 
@@ -76,7 +77,12 @@ Public Class Form1
         ch = Convert.ToInt16(cbbAOChannel.SelectedIndex)
         Me.slot = cbbSlot.SelectedIndex + 1
         Me.port = cbbPort.SelectedIndex
-        writeData = [Single].Parse(Me.tbAO.Text)
+        Try
+            writeData = [Single].Parse(Me.tbAO.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+            Exit Sub
+        End Try
 
         Dim bUpDownMode As Boolean = False
         ' Resolution and range are fixed at 12 bits and -10..10 V.
@@ -124,6 +130,7 @@ Public Class Form1
             writeData = UInt32.Parse(Me.tbDOinDIO.Text, Globalization.NumberStyles.HexNumber)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+            Exit Sub
         End Try
 
 

@@ -25,6 +25,15 @@ Public Class Form1Tests
         Return If(output Is Nothing, Nothing, Ctl(Of TextBox)(output).Text)
     End Function
 
+    ' Bad input brings up the error box; a timer closes it, as a user's OK would.
+    Private Sub ClickPastError(button As String, input As String, text As String)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub() Application.OpenForms(Application.OpenForms.Count - 1).Close()
+            timer.Start()
+            Click(button, input, text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Start_SelectsDefaultsAndInitialisesSlot1()
         ' Written before Load, so only Load's Initial(1) clears it.
@@ -62,6 +71,8 @@ Public Class Form1Tests
         Choose("cbbDIgroup", 0)
         Click("button1", "tbDO", "12AB")
         Assert.Equal("12AB", Click("button2", output:="tbDI"))
+        ClickPastError("button1", "tbDO", "0xFF")
+        Assert.Equal("12AB", Click("button2", output:="tbDI"))
     End Sub
 
     <Fact>
@@ -69,12 +80,16 @@ Public Class Form1Tests
         form.Show()
         Click("button3", "tbAO", "5.0")
         Assert.Equal("5.002443", Click("button4", output:="tbAI"))
+        ClickPastError("button3", "tbAO", "")
+        Assert.Equal("5.002443", Click("button4", output:="tbAI"))
     End Sub
 
     <Fact>
     Public Sub WriteDOGroupInDIO_ReadsBackFromDIO()
         form.Show()
         Click("button6", "tbDOinDIO", "A5")
+        Assert.Equal("A5", Click("button5", output:="tbDIinDIO"))
+        ClickPastError("button6", "tbDOinDIO", "zz")
         Assert.Equal("A5", Click("button5", output:="tbDIinDIO"))
     End Sub
 End Class
