@@ -34,6 +34,14 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' Text written by one button reads back through the other; bad text then changes nothing.
+    Private Sub AssertReadsBack(write As String, input As String, text As String, read As String, output As String, expected As String, badText As String)
+        Click(write, input, text)
+        Assert.Equal(expected, Click(read, output:=output))
+        ClickPastError(write, input, badText)
+        Assert.Equal(expected, Click(read, output:=output))
+    End Sub
+
     <Fact>
     Public Sub Start_SelectsDefaultsAndInitialisesSlot1()
         ' Written before Load, so only Load's Initial(1) clears it.
@@ -69,27 +77,18 @@ Public Class Form1Tests
     Public Sub WriteDOGroup_ReadsBackFromDIGroup8()
         form.Show()
         Choose("cbbDIgroup", 0)
-        Click("button1", "tbDO", "12AB")
-        Assert.Equal("12AB", Click("button2", output:="tbDI"))
-        ClickPastError("button1", "tbDO", "0xFF")
-        Assert.Equal("12AB", Click("button2", output:="tbDI"))
+        AssertReadsBack("button1", "tbDO", "12AB", "button2", "tbDI", "12AB", "0xFF")
     End Sub
 
     <Fact>
     Public Sub WriteAOFloat_ReadsBackFromAI()
         form.Show()
-        Click("button3", "tbAO", "5.0")
-        Assert.Equal("5.002443", Click("button4", output:="tbAI"))
-        ClickPastError("button3", "tbAO", "")
-        Assert.Equal("5.002443", Click("button4", output:="tbAI"))
+        AssertReadsBack("button3", "tbAO", "5.0", "button4", "tbAI", "5.002443", "")
     End Sub
 
     <Fact>
     Public Sub WriteDOGroupInDIO_ReadsBackFromDIO()
         form.Show()
-        Click("button6", "tbDOinDIO", "A5")
-        Assert.Equal("A5", Click("button5", output:="tbDIinDIO"))
-        ClickPastError("button6", "tbDOinDIO", "zz")
-        Assert.Equal("A5", Click("button5", output:="tbDIinDIO"))
+        AssertReadsBack("button6", "tbDOinDIO", "A5", "button5", "tbDIinDIO", "A5", "zz")
     End Sub
 End Class
