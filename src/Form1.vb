@@ -78,7 +78,7 @@ Public Class Form1
         Me.slot = cbbSlot.SelectedIndex + 1
         Me.port = cbbPort.SelectedIndex
         Try
-            writeData = [Single].Parse(Me.tbAO.Text)
+            writeData = Single.Parse(Me.tbAO.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             Exit Sub
@@ -90,7 +90,7 @@ Public Class Form1
     End Sub
 
     Private Sub button4_Click(sender As Object, e As EventArgs) Handles button4.Click
-        Dim readData As [Single] = 0
+        Dim readData As Single = 0
         Dim ch As Short = 0
         Dim group As Integer = 0
 
